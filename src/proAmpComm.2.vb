@@ -10,6 +10,8 @@ Partial Public Class proAmpComm
     ''' One row per channel and one column per stored field, in the order Save writes them: 0
     ''' channel number, 1 gain index, 2 positive input index, 3 negative input index, 4 low-pass
     ''' index, 5 notch index, 6 offset plus 10000, 7 audio route (0 none, 1 Audio 1, 2 Audio 2).
+    ''' Being Object(,), each cell can hold any type. Reads come back late-bound and need CInt or a
+    ''' similar conversion before arithmetic, and a cell that is still Nothing converts to 0.
     ''' </summary>
     Dim settingArray(chanCount - 1, settingCount - 1)
 

@@ -21,11 +21,6 @@ Partial Public Class proAmpComm
     Private hLogFile As Integer
 
     Private MixNo As Integer
-    ''' <summary>
-    ''' Being Object(,), each cell can hold any type. Reads come back late-bound and need CInt or a
-    ''' similar conversion before arithmetic, and a cell that is still Nothing converts to 0.
-    ''' </summary>
-    Private settingArray As Object(,)
     Private channel As Integer
     Private gain As Integer
     Private hp_pos As Integer
