@@ -47,7 +47,7 @@ Public Class ConfigurationTests
 
     <Fact>
     Sub SaveWritesTheFormatThatLoadReadsBack()
-        Dim path = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cfg")
+        Dim path = TempPath()
         Dim saved As String()
         Using form = Start("Cancel")
             SetChannel(form, 1, 3, 1, 0, 8, 2, 500)

@@ -104,9 +104,14 @@ Friend Module Ui
         Loop
     End Function
 
+    ''' <summary>A new .cfg path in the temporary folder, with no file there yet.</summary>
+    Function TempPath() As String
+        Return System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cfg")
+    End Function
+
     ''' <summary>A new file in the temporary folder with these lines.</summary>
     Function TempFile(ParamArray lines() As String) As String
-        Dim path = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cfg")
+        Dim path = TempPath()
         File.WriteAllLines(path, lines)
         Return path
     End Function
