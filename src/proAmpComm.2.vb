@@ -530,6 +530,7 @@ Partial Public Class proAmpComm
         sFile.CreatePrompt = True
         If sFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim configFile As New StreamWriter(sFile.FileName)
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description) : Exit Sub
 
         ' If both audio buttons are checked, the value 2 wins. If neither is checked, the value is
         ' 0.
@@ -554,6 +555,7 @@ Partial Public Class proAmpComm
             configFile.Write(strBuff)
         Next B
         configFile.Close()
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description) : Exit Sub
         Dim FileName = System.IO.Path.GetFileName(sFile.FileName)
         lblConfigStrip.Text = "Configuration file:  " & FileName
     End Sub

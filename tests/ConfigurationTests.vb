@@ -57,6 +57,16 @@ Public Class ConfigurationTests
             form.SaveConfigurationToolStripMenuItem.PerformClick()
             saved = Rows(form)
             Assert.Equal("Configuration file:  " & System.IO.Path.GetFileName(path), form.lblConfigStrip.Text)
+            ' A folder that isn't there can't be opened, and the full device can't be written: each
+            ' shows the error after the Save prompt, and the label keeps the file last saved.
+            For Each unwritable In {System.IO.Path.Combine(System.IO.Path.GetTempPath(), "missing", "x.cfg"), "/dev/full"}
+                Answer("Save", unwritable)
+                Answer("OK")
+                Answer("OK")
+                form.SaveConfigurationToolStripMenuItem.PerformClick()
+                Assert.Equal({"DialogForm: Save As", "MessageBoxForm: Save", "MessageBoxForm: "}, Answered.Skip(Answered.Count - 3))
+                Assert.Equal("Configuration file:  " & System.IO.Path.GetFileName(path), form.lblConfigStrip.Text)
+            Next
         End Using
         Dim lines = File.ReadAllLines(path)
         Assert.Equal(8, lines.Length)
