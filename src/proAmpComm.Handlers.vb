@@ -23,7 +23,7 @@ Partial Public Class proAmpComm
         InitializeComponent()
     End Sub
 
-    Private Sub GSMTimed_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub proAmpComm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' With errors ignored, a failure while building the control arrays leaves them Nothing,
         ' and every later indexed use of them fails.
         On Error Resume Next
@@ -585,7 +585,7 @@ Partial Public Class proAmpComm
 
     End Sub
 
-    Public Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer.Tick
+    Public Sub Timer_Tick(sender As Object, e As EventArgs) Handles Timer.Tick
 
     End Sub
 
