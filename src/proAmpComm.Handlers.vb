@@ -68,14 +68,14 @@ Partial Public Class proAmpComm
     End Sub
 
     Private Sub btnSelectAll_Click(sender As Object, e As EventArgs) Handles btnSelectAll.Click
-        For i = 0 To 7
+        For i = 0 To chanCount - 1
             PasteCheckBoxes(i).Checked = True
         Next
 
     End Sub
 
     Private Sub btnClearAll_Click(sender As Object, e As EventArgs) Handles btnClearAll.Click
-        For i = 0 To 7
+        For i = 0 To chanCount - 1
             PasteCheckBoxes(i).Checked = False
         Next
     End Sub
@@ -127,7 +127,7 @@ Partial Public Class proAmpComm
     ''' The 100 ms gap between channels comes on top of the 60 ms pause inside each Send_Channel.
     ''' </summary>
     Private Sub btnSendAll_Click(sender As Object, e As EventArgs) Handles btnSendAll.Click
-        For i = 1 To 8
+        For i = 1 To chanCount
             Call Send_Channel(i)
             Call delay(100)
         Next i
@@ -192,13 +192,13 @@ Partial Public Class proAmpComm
 
         ' A route with no button checked stays 0. When neither route is chosen, both are 0 and the
         ' equality check below rejects the request.
-        For i = 0 To 7
+        For i = 0 To chanCount - 1
             If Audio1RadioBtns(i).Checked Then
                 chan1 = i + 1
                 Exit For
             End If
         Next i
-        For i = 0 To 7
+        For i = 0 To chanCount - 1
             If Audio2RadioBtns(i).Checked Then
                 chan2 = i + 1
                 Exit For
@@ -260,7 +260,7 @@ Partial Public Class proAmpComm
     End Sub
 
     Private Sub btnZeroAll_Click(sender As Object, e As EventArgs) Handles btnZeroAll.Click
-        For i = 1 To 8
+        For i = 1 To chanCount
             Call Zero_a_channel(i)
             Call delay(100)
         Next i
@@ -391,7 +391,7 @@ Partial Public Class proAmpComm
     ''' source stays, which is channel 1 at start. The pink panel marks a copy waiting to be pasted.
     ''' </summary>
     Private Sub btnCopySelected_Click(sender As Object, e As EventArgs) Handles btnCopySelected.Click
-        For i = 0 To 7
+        For i = 0 To chanCount - 1
             If CopyRadioBtns(i).Checked Then
                 channel_to_copy = i
             End If
@@ -411,7 +411,7 @@ Partial Public Class proAmpComm
         lo_pass = LPCombos(channel_to_copy).SelectedIndex
         notch = NotchCombos(channel_to_copy).SelectedIndex
         offset = OffsetUpDns(channel_to_copy).Value
-        For i = 0 To 7
+        For i = 0 To chanCount - 1
             If PasteCheckBoxes(i).Checked Then
                 If i <> channel_to_copy Then
                     GainCombos(i).SelectedIndex = gain
@@ -473,28 +473,28 @@ Partial Public Class proAmpComm
 
             configFile.Close()
 
-            For i = 0 To 7
+            For i = 0 To chanCount - 1
                 GainCombos(i).SelectedIndex = settingArray(i, 1)
             Next
-            For i = 0 To 7
+            For i = 0 To chanCount - 1
                 InPosCombos(i).SelectedIndex = settingArray(i, 2)
             Next
-            For i = 0 To 7
+            For i = 0 To chanCount - 1
                 InNegCombos(i).SelectedIndex = settingArray(i, 3)
             Next
-            For i = 0 To 7
+            For i = 0 To chanCount - 1
                 LPCombos(i).SelectedIndex = settingArray(i, 4)
             Next
-            For i = 0 To 7
+            For i = 0 To chanCount - 1
                 NotchCombos(i).SelectedIndex = settingArray(i, 5)
             Next
             ' Undoes the +10000 that Save adds, so a stored 10500 shows as 500.
-            For i = 0 To 7
+            For i = 0 To chanCount - 1
                 OffsetUpDns(i).Value = settingArray(i, 6) - 10000
             Next
             ' An audio value other than 0, 1 or 2 leaves both buttons for that channel as they
             ' were.
-            For i = 0 To 7
+            For i = 0 To chanCount - 1
                 If settingArray(i, 7) = 0 Then
                     Audio1RadioBtns(i).Checked = False
                     Audio2RadioBtns(i).Checked = False
@@ -534,7 +534,7 @@ Partial Public Class proAmpComm
 
         ' If both audio buttons are checked, the value 2 wins. If neither is checked, the value is
         ' 0.
-        For B = 0 To 7
+        For B = 0 To chanCount - 1
             If Audio1RadioBtns(B).Checked Then
                 audioJumper = 1
             End If
