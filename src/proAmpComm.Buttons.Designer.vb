@@ -1,5 +1,4 @@
 Partial Class proAmpComm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents btnZeroAll As System.Windows.Forms.Button
     Friend WithEvents btnPasteSelected As System.Windows.Forms.Button

@@ -1,5 +1,4 @@
 Partial Class proAmpComm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents MSComm1 As System.IO.Ports.SerialPort
     Friend WithEvents Timer As System.Windows.Forms.Timer

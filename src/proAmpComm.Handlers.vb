@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.IO.Ports
 
 Partial Public Class proAmpComm
-    Inherits System.Windows.Forms.Form
 
     Dim chanCount As Integer = 8
     Dim settingCount As Integer = 8

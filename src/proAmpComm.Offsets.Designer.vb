@@ -1,5 +1,4 @@
 Partial Class proAmpComm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents btnSend8 As Button
     Friend WithEvents btnSendAll As Button
